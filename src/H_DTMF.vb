@@ -1,0 +1,53 @@
+Module H_DTMF
+    Sub DTMF_Default()
+        ' Code rows 177 to 191 match grid rows 0 to 14.
+        Dim RID As Integer = 177
+
+        Forminit = True
+        With AFDTMF
+            .ComboBox1.SelectedIndex = 3
+            .ComboBox2.SelectedIndex = 3
+            .TextBoxID.Text = "80808"
+            WD(1, 204) = 3
+            WD(2, 204) = 3
+            WD(10, 203) = 8
+            WD(11, 203) = 0
+            WD(13, 203) = 0
+            WD(14, 203) = 8
+            WD(15, 203) = 2
+
+            Forminit = False
+
+            .DGV.Item(1, 0).Value = "20202"
+            DEMFtoWD(RID, "20202")
+
+            For ROW_i As Integer = 1 To 13
+                .DGV.Item(1, ROW_i).Value = ""
+                DEMFtoWD(RID + ROW_i, "")
+            Next
+
+            .DGV.Item(1, 14).Value = "30303"
+            DEMFtoWD(RID + 14, "30303")
+
+
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' All five bytes are reset to 255 first, so positions past the string's length stay 255. An
+    ''' empty string leaves every byte at 255.
+    ''' </summary>
+    Sub DEMFtoWD(Z As Integer, S As String)
+        Dim XX As String
+        For JJ As Integer = 0 To 4
+            WD(JJ, Z) = 255
+        Next
+        If S.Length > 0 Then
+            For jj As Integer = 1 To S.Length
+                XX = Mid(S, jj, 1)
+                WD(jj - 1, Z) = Asc(XX)
+            Next
+        End If
+    End Sub
+
+End Module
