@@ -84,15 +84,15 @@ Public Class AFDTMF
 
     Private Sub TextBoxID_LostFocus(sender As Object, e As EventArgs) Handles TextBoxID.LostFocus
 
-        ' An empty ID is replaced by "80808" before it is stored. Each character's ASCII code goes
-        ' into record 203 starting at byte 10, so "80808" is written as 56, 48, 56, 48, 56 in
-        ' bytes 10 to 14.
+        ' An empty ID is replaced by "80808" before it is stored. Each digit's value goes into
+        ' record 203 starting at byte 10, so "80808" is written as 8, 0, 8, 0, 8 in bytes 10 to 14,
+        ' and 255 follows a shorter ID.
         If TextBoxID.Text = "" Then TextBoxID.Text = "80808"
         Try
 
             Dim RowCN As Integer = TextBoxID.Text.Length
-            For i As Integer = 1 To RowCN
-                WD(9 + i, 203) = Asc(Mid(TextBoxID.Text, i, 1))
+            For i As Integer = 1 To 5
+                WD(9 + i, 203) = IIf(i > RowCN, 255, Val(Mid(TextBoxID.Text, i, 1)))
             Next
         Catch ex As Exception
 
@@ -149,17 +149,17 @@ Public Class AFDTMF
         Dim EditS As String = DGV.Item(ColumnI, RowI).Value
         Select Case ColumnI
             Case 1
-                ' Grid row r is stored in record 177 + r. Bytes 0 to 4 are first set to 255, so a
-                ' shorter code leaves 255 padding. For example, "123" is stored as 49, 50, 51,
+                ' Grid row r is stored in record 176 + r. Bytes 0 to 4 are first set to 255, so a
+                ' shorter code leaves 255 padding. For example, "123" is stored as 1, 2, 3,
                 ' 255, 255.
                 For i As Integer = 0 To 4
-                    WD(i, 177 + RowI) = 255
+                    WD(i, 176 + RowI) = 255
                 Next
 
                 If EditS <> "" Then
                     Dim EditL As Integer = EditS.Length
                     For i As Integer = 1 To EditL
-                        WD(i - 1, 177 + RowI) = Asc(Mid(EditS, i, 1))
+                        WD(i - 1, 176 + RowI) = Val(Mid(EditS, i, 1))
                     Next
                 End If
 
@@ -233,6 +233,7 @@ Public Class AFDTMF
         End Select
     End Sub
     Private Sub Textbox1_Chr13()
+        DGV.CurrentCell.Value = TextBox1.Text
     End Sub
 
     Private Sub TextBox1_LostFocus(sender As Object, e As EventArgs) Handles TextBox1.LostFocus, GroupBox2.Click, GroupBox1.Click, Panel1.Click

@@ -224,10 +224,10 @@ Public Class AFother
             ' bottom.
             Case Is < NN1
                 bb1 = NN1
-                FormMsgBox(LangStr(1628), 6, LS(1629, LSp), 400, 160)
+                FormMsgBox(LSS(1628), 6, LS(1629, LSp), 400, 160)
             Case Is > MM1
                 bb1 = NN1
-                FormMsgBox(LangStr(1628), 6, LS(1630, LSp), 400, 160)
+                FormMsgBox(LSS(1628), 6, LS(1630, LSp), 400, 160)
             Case Else
         End Select
         TextBox3.Text = bb1
@@ -265,10 +265,10 @@ Public Class AFother
             ' limit, is reset to the band top.
             Case Is > MNN1
                 bb1 = MNN1
-                FormMsgBox(LangStr(1628), 6, LS(1631, LSp), 400, 160)
+                FormMsgBox(LSS(1628), 6, LS(1631, LSp), 400, 160)
             Case Is < mm1
                 bb1 = MNN1
-                FormMsgBox(LangStr(1628), 6, LS(1630, LSp), 400, 160)
+                FormMsgBox(LSS(1628), 6, LS(1630, LSp), 400, 160)
             Case Else
         End Select
         TextBox4.Text = bb1
@@ -443,7 +443,7 @@ ER2:
             COMclose()
             A.TSS2.Text = LS(1636, LSp)
             OtherRmsg.Text = LS(1638, LSp)
-            FormMsgBox(LangStr(1628), 61, LS(1638, LSp), 275, 175)
+            FormMsgBox(LSS(1628), 61, LS(1638, LSp), 275, 175)
         Catch ex As Exception
         End Try
         GoTo ER2
@@ -453,7 +453,7 @@ ER1:
         Catch ex As Exception
         End Try
         A.TSS2.Text = LS(1644, LSp)
-        FormMsgBox(LangStr(1628), 61, LS(1644, LSp), 275, 175)
+        FormMsgBox(LSS(1628), 61, LS(1644, LSp), 275, 175)
         PG.Visible = False
         PG.Visible = False
         OtherRmsg.Text = ""

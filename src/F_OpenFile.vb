@@ -74,7 +74,7 @@ Module F_OpenFile
             Runcode = True
         Catch
             aa = Num
-            Z_.MsgboxCH(LangStr(1220), 16)
+            Z_.MsgboxCH(LSS(1220), 16)
             Runcode = False
         End Try
 

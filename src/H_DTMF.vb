@@ -1,7 +1,7 @@
 Module H_DTMF
     Sub DTMF_Default()
-        ' Code rows 177 to 191 match grid rows 0 to 14.
-        Dim RID As Integer = 177
+        ' Code rows 176 to 190 match grid rows 0 to 14.
+        Dim RID As Integer = 176
 
         Forminit = True
         With AFDTMF
@@ -12,6 +12,7 @@ Module H_DTMF
             WD(2, 204) = 3
             WD(10, 203) = 8
             WD(11, 203) = 0
+            WD(12, 203) = 8
             WD(13, 203) = 0
             WD(14, 203) = 8
             WD(15, 203) = 2
@@ -45,7 +46,7 @@ Module H_DTMF
         If S.Length > 0 Then
             For jj As Integer = 1 To S.Length
                 XX = Mid(S, jj, 1)
-                WD(jj - 1, Z) = Asc(XX)
+                WD(jj - 1, Z) = Val(XX)
             Next
         End If
     End Sub

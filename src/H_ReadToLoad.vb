@@ -130,7 +130,7 @@ Module H_ReadToLoad
         Dim CTCS As String = Left(S, 1)
         Select Case CTCS
             Case "F"
-                S = LangStr(1414)
+                S = LSS(1414)
             Case "8"
                 S = Replace("D" & TenToEight(CInt(Val("&H" & Mid(S, 2, 3)))) & "N", " ", "")
             Case "C"
@@ -144,7 +144,7 @@ Module H_ReadToLoad
                     DD = 0
                 End Try
                 If DD = 0 Then
-                    S = LangStr(1414)
+                    S = LSS(1414)
                 Else
                     S = DD.ToString("F1")
                 End If

@@ -23,7 +23,7 @@ Module Module1_ZFile
             Dim n As Integer = DATi - 1
             objReader1.Close()
             If AllW(0) <> DatFirstName Then
-                Z_.MsgboxCH(LangStr(1219), 16)
+                Z_.MsgboxCH(LSS(1219), 16)
                 Exit Sub
             End If
             For DATi = 1 To n - 1
@@ -36,7 +36,7 @@ Module Module1_ZFile
             Next
             ReadToLoad()
         Catch
-            Z_.MsgboxCH(LangStr(1220), 16)
+            Z_.MsgboxCH(LSS(1220), 16)
         End Try
     End Sub
 

@@ -102,7 +102,7 @@ Module RW_Connect
 
         Next
         ' The message appears only after every attempt has failed.
-        If disp = True Then FormMsgBox(LangStr(1628), 61, LS(1647, LSp), 275, 175) '"错误"//ERROR
+        If disp = True Then FormMsgBox(LSS(1628), 61, LS(1647, LSp), 275, 175) '"错误"//ERROR
         Return False
 
     End Function
@@ -120,7 +120,7 @@ Module RW_Connect
             End Try
             If TD > 0 Then Sleep(TD)
         Next
-        If disp = True Then FormMsgBox(LangStr(1628), 61, LS(1647, LSp), 275, 175) '"错误"//ERROR
+        If disp = True Then FormMsgBox(LSS(1628), 61, LS(1647, LSp), 275, 175) '"错误"//ERROR
         Return False
     End Function
 

@@ -382,6 +382,10 @@ Module Z_sub
         HEXss = Hex(n)
         If n < 16 Then HEXss = "0" & HEXss
     End Function
+    Public Function MCodeREAD(ByVal n As Byte) As String
+        ' The byte as two hex digits, e.g. 6 gives "06".
+        Return HEXss(n)
+    End Function
     Public Function Array_string(ByVal A As Byte(), ByVal p1 As Integer, ByVal p2 As Integer) As String
         Dim s As String = ""
         Try
@@ -464,6 +468,8 @@ Module U_uart
                     ' Buckets ports by number, so COM10 lists after COM9 rather than in string
                     ' order.
                     CLi = Mid(ComStr, 4, ComStr.Length - 3)
+                    ' Names such as /dev/ttyS0 that are not COM and a number are left out.
+                    If Left(ComStr, 3) <> "COM" OrElse Not IsNumeric(CLi) Then Continue For
                     CNum = CInt(CLi)
                     ' Only port numbers below ComMaxN are kept; names of three characters or fewer
                     ' are skipped.

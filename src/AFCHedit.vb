@@ -1,0 +1,3 @@
+Public Class AFCHedit
+
+End Class

@@ -1,0 +1,3 @@
+Public Class AFTone
+
+End Class

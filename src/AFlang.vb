@@ -1,0 +1,3 @@
+Public Class AFlang
+
+End Class

@@ -1,0 +1,3 @@
+Public Class AFmodel
+
+End Class
