@@ -295,6 +295,8 @@ Partial Public Class A
     ''' </summary>
     Private Sub DTMFMenuItem_Click(sender As Object, e As EventArgs) Handles DTMFMenuItem.Click
         With AFDTMF
+            ' A closed AFDTMF is made anew; like the first, it becomes an MDI child before it shows.
+            .MdiParent = Me
             Try
                 Select Case .WindowState
                     Case FormWindowState.Minimized

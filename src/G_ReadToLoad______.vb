@@ -8,13 +8,12 @@ Module G_ReadToLoad更新介面控件
                 Forminit = True
                 CHac(Z) = 0
                 .DGV.Rows(Z).Cells(0).Style.BackColor = AFCH_ChannelNo_backcolor
-                ' Column 2 stays writable so a frequency can be typed into a cleared row. Every
-                ' other column is locked until a frequency exists.
+                ' Column 2 is made writable, also where a loaded channel had locked it, so a
+                ' frequency can be typed into a cleared row. Every other column is locked until a
+                ' frequency exists.
                 For AA = 1 To .DGV.Columns.Count - 1
                     .DGV.Item(AA, Z).Value = ""
-                    If AA <> 2 Then
-                        .DGV.Item(AA, Z).ReadOnly = True
-                    End If
+                    .DGV.Item(AA, Z).ReadOnly = AA <> 2
                 Next
                 ' Every byte of the channel row is set to 0xFF, the pattern the loader treats as
                 ' empty.

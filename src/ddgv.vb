@@ -88,10 +88,10 @@ Module Ddgv
                 CS(K) = WD(I, Z)
                 K = K + 1
             Next
-            ' Code page 936 is GBK; all 12 bytes of CS are decoded, with unused slots left at
-            ' zero.
+            ' Code page 936 is GBK; all 12 bytes of CS are decoded, and the unused slots left at
+            ' zero are cut off with the padding.
             CHname = Encoding.GetEncoding(936).GetString(CS)
-            CHname = RTrim(CHname)
+            CHname = RTrim(CHname.TrimEnd(ChrW(0)))
             ' Name rows start at 256, so Z = 300 stores its length in CHacN(44).
             CHacN(Z - 256) = CHname.Length
         Catch ex As Exception

@@ -59,13 +59,12 @@ Public Class MainWindowTests
     Sub AboutShowsNameAndVersion()
         UI.Run(Sub()
                    Dim Title As String = "", Version As String = ""
-                   UI.WhenShown(Function(D) TypeOf D Is AFabout,
-                                Sub(D)
-                                    Title = D.Text
-                                    Version = F.AFabout.LB2.Text
-                                    D.Close()
-                                End Sub,
-                                Sub() F.A.AboutMenu.PerformClick())
+                   UI.Answering(Sub() F.A.AboutMenu.PerformClick(),
+                                UI.Dialog(Of AFabout)(Sub(D)
+                                                          Title = D.Text
+                                                          Version = D.LB2.Text
+                                                          D.Close()
+                                                      End Sub))
                    Assert.Equal("H777D-PMR", Title)
                    Assert.Contains("VER001.01", Version)
                End Sub)
@@ -87,8 +86,8 @@ Public Class MainWindowTests
                        Assert.Equal("ReadWriteLatency = " & RwLatency, Lines(2))
                        Assert.Equal("RWTSave = 0", Lines(3))
                    Finally
-                       RemoveHandler F.A.Closing, KeepOpen
                        File.WriteAllText(SettingPath.Replace("\", "/"), Kept)
+                       RemoveHandler F.A.Closing, KeepOpen
                    End Try
                    Assert.True(F.A.Visible)
                End Sub)
