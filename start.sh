@@ -11,7 +11,7 @@ out=$root/src/bin/Release/net48
 n=$(sed -n 's/^ *comport *= *\([0-9]*\).*/\1/Ip' "$out/H777D-PMR.ini")
 [ "${n:-0}" -gt 0 ] || n=4
 stubs/radio-line.sh start "$out" "$n" "$out/radio.dat"
-trap 'stubs/radio-line.sh stop "$out"' EXIT
+trap '"$root"/stubs/radio-line.sh stop "$out"' EXIT
 x=""
 [ -n "${DISPLAY:-}" ] || x="xvfb-run -a"
 cd "$out"
