@@ -149,19 +149,7 @@ Module D_OBJinit
 
         End With
 
-        'GA-AFoptmal Option 126-133语言
-        With AFoptional
-            .ComboBox20.Items.Clear()
-
-            Dim ss As String
-            ' This gives 20000 entries from 00.000 to 99.995 in steps of 0.005. Index i shows i *
-            ' 0.005, so 2500 shows 12.500. The decimal separator follows the current culture.
-            For i As Integer = 0 To 19999
-                ss = Format((i * 0.005), "00.000")
-                .ComboBox20.Items.Add(ss)
-            Next
-
-        End With
+        'GA-AFoptmal Option 126-133语言: AFoptional fills its ComboBox20 when it is made.
         Return True
     End Function
 End Module
