@@ -8,8 +8,8 @@ Module H_DTMF
             .ComboBox1.SelectedIndex = 3
             .ComboBox2.SelectedIndex = 3
             .TextBoxID.Text = "80808"
-            WD(1, 204) = 3
             WD(2, 204) = 3
+            WD(3, 204) = 3
             WD(10, 203) = 8
             WD(11, 203) = 0
             WD(12, 203) = 8

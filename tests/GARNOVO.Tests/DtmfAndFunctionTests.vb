@@ -41,7 +41,9 @@ Public Class DtmfAndFunctionTests
                    OpenDtmf()
                    WD(0, 177) = 4
                    WD(12, 203) = 5
+                   WD(3, 204) = 1
                    F.AFDTMF.BNDefault.PerformClick()
+                   Assert.Equal(New Byte() {3, 3}, Row(204, 2, 3))
                    Assert.Equal(New Byte() {2, 0, 2, 0, 2}, Row(176, 0, 4))
                    Assert.Equal(New Byte() {255, 255, 255, 255, 255}, Row(177, 0, 4))
                    Assert.Equal(New Byte() {3, 0, 3, 0, 3}, Row(190, 0, 4))
@@ -50,6 +52,7 @@ Public Class DtmfAndFunctionTests
                    Assert.Equal("", F.AFDTMF.DGV(1, 1).Value)
                    Assert.Equal("30303", F.AFDTMF.DGV(1, 14).Value)
                    Assert.Equal("80808", F.AFDTMF.TextBoxID.Text)
+                   Assert.Equal(3, F.AFDTMF.ComboBox2.SelectedIndex)
                    Assert.Equal(New Byte() {8, 0, 8, 0, 8}, Row(203, 10, 14))
                    UI.Pump()
                    F.AFDTMF.Close()

@@ -34,6 +34,10 @@ Public Class OptionalFeaturesTests
                        .ComboBox20.SelectedIndex = 25
                        .TextBox2.Text = "145.5"
                        UI.Raise(.TextBox2, "OnLeave", EventArgs.Empty)
+                       Dim SideKeys = {WD(10, 242), WD(11, 242), WD(14, 242), WD(15, 242)}
+                       .TextBox5.Text = "145.5"
+                       UI.Raise(.TextBox5, "OnLeave", EventArgs.Empty)
+                       Assert.Equal(SideKeys, {WD(10, 242), WD(11, 242), WD(14, 242), WD(15, 242)})
                        Assert.Equal(1, CInt(WD(13, 228)))
                        Assert.Equal(&H9, CInt(WD(10, 228)))
                        Assert.Equal(2, CInt(WD(4, 228)))
