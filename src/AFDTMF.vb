@@ -149,19 +149,9 @@ Public Class AFDTMF
         Dim EditS As String = DGV.Item(ColumnI, RowI).Value
         Select Case ColumnI
             Case 1
-                ' Grid row r is stored in record 176 + r. Bytes 0 to 4 are first set to 255, so a
-                ' shorter code leaves 255 padding. For example, "123" is stored as 1, 2, 3,
-                ' 255, 255.
-                For i As Integer = 0 To 4
-                    WD(i, 176 + RowI) = 255
-                Next
-
-                If EditS <> "" Then
-                    Dim EditL As Integer = EditS.Length
-                    For i As Integer = 1 To EditL
-                        WD(i - 1, 176 + RowI) = Val(Mid(EditS, i, 1))
-                    Next
-                End If
+                ' Grid row r is stored in record 176 + r, the way DTMF_Default stores it: "123" is
+                ' stored as 1, 2, 3, 255, 255. A cleared cell (Nothing) leaves all five at 255.
+                DEMFtoWD(176 + RowI, EditS & "")
 
         End Select
     End Sub
