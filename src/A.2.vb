@@ -54,6 +54,7 @@ Module SC_SendHand握手
                     End Try
                 Next i
             End If
+            If .IsOpen = True Then .Close()
         End With
 
         ' Reached only when no port answered the handshake.

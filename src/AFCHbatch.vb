@@ -156,10 +156,10 @@ Public Class AFCHbatch
             With AFCH
                 For k = fzh To fzhmax
                     ' The offset counts from channel 1, not from the start of the range. Row k
-                    ' gets k+1 steps, so the first channel is already one step away. Example: 25.0
-                    ' kHz, increasing, start 400.00000 MHz, range 3..5 gives 400.075, 400.100 and
-                    ' 400.125.
-                    xxx = chj * (k + 1) / 1000.0
+                    ' gets k steps, so channel 1 gets the start frequency. Example: 25.0 kHz,
+                    ' increasing, start 400.00000 MHz, range 3..5 gives 400.050, 400.075 and
+                    ' 400.100.
+                    xxx = chj * k / 1000.0
                     RXFk = RXF + xxx * jiasub
                     TXFk = TXF + xxx * jiasub
                     ' The first out-of-range frequency ends the loop. Channels already written

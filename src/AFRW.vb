@@ -80,9 +80,9 @@ Public Class AFRW
                         Runcode = False
                     End Try
                     If Runcode = False Then
+                        Me.PanelBN.Enabled = True
                         If RunClose = True Then RunClose = False : Exit Sub
                         Me.Label1.Text = LSS(1646)
-                        Me.PanelBN.Enabled = True
                         Exit Sub
                     End If
                 Loop Until MsgKey = 0 Or MsgKey = 1
@@ -150,11 +150,11 @@ Public Class AFRW
             If RRn <> 68 Then Runcode = False
 
         Catch
-
+            Runcode = False
         End Try
         If Runcode = False Then
             If ReadFromRadio = True Then DSTFF(Runcode, ">>" + WWss + " ,<<" + RRss, Tnow9, False)
-            Return False
+            GoTo err1
         End If
         If RRn = 68 Then
             If RRtoWD(0) = False Then GoTo err1
@@ -189,7 +189,7 @@ Public Class AFRW
                 End If
 
             Catch
-
+                Runcode = False
             End Try
             If Runcode = False Then
                 If ReadFromRadio = True Then DSTFF(Runcode, ">>" + WWss + " ,<<" + RRss, Tnow9, False)

@@ -335,7 +335,7 @@ Public Class AFother
             Else
                 GoTo ER1
             End If
-            If W1FC0(6) = 0 Then
+            If W1FC0(4) = 0 Then
                 CheckBox1.Checked = 0
             Else
                 CheckBox1.Checked = 1
@@ -355,13 +355,14 @@ Public Class AFother
             ' Rebuilds the low limit as the hundreds digit from W1FC0(10) followed by the BCD byte
             ' W1FC0(11), the reverse of TextBox3_Leave.
             mmHx = W1FC0(10).ToString & NUMtoHEX(kk)
-            ' A low limit under 400 ticks the dual-band option. Otherwise the above-480 option
-            ' follows W1FC0(15).
+            ' A low limit under 400 ticks the dual-band option. The above-480 option follows
+            ' W1FC0(15).
             If CInt(mmHx) < 400 Then
                 CheckBox4.Checked = 1
             Else
-                If W1FC0(15) = 1 Then CheckBox3.Checked = 1
+                CheckBox4.Checked = 0
             End If
+            CheckBox3.Checked = (W1FC0(15) = 1)
             Dim TextStr As String = ""
             For I As Integer = 4 To 10
                 ' Zero bytes are skipped. The text is then upper-cased and trimmed of padding
@@ -376,9 +377,9 @@ Public Class AFother
             TextBox6.Text = Trim(TextStr.ToUpper)
             TextStr = ""
             For I As Integer = 2 To 3
-                If WD(I, 229) <> 0 Then TextStr = TextStr & Hex(WD(I, 229))
+                If WD(I, 229) <> 0 Or TextStr <> "" Then TextStr = TextStr & Hex(WD(I, 229)).PadLeft(2, "0"c)
             Next
-            ' Zero bytes were left out before the hex string is turned back into decimal.
+            ' A zero high byte was left out before the hex string is turned back into decimal.
             If TextStr <> Nothing Then TextStr = CInt("&H" & TextStr)
             TextBox7.Text = Trim(TextStr)
             PG.Value = PG.Maximum
@@ -426,7 +427,7 @@ ER2:
             Runcode = SCsend1(W1FC0, &H15, RwLatency, RWCycles, 1, "06") '校正参数
             DSTFF(True, " 握手 >> " & WWss & "  << " & RRss & "  T" & TT1, Tnow9, False)
             Sleep(200)
-            Runcode = SCsend1(W1EE0, &H14, RwLatency, RWCycles, 1, "06") '校正参数
+            Runcode = SCsend1(W1EE0, &H14, RwLatency, RWCycles, 1, "06") And Runcode '校正参数
             DSTFF(True, " 握手 >> " & WWss & "  << " & RRss & "  T" & TT1, Tnow9, False)
             Dim ADDrr As Integer = &HE50
             ' ReDim without Preserve empties WW and sizes it to 21 elements (0..&H14) before
@@ -445,6 +446,7 @@ ER2:
             OtherRmsg.Text = LS(1638, LSp)
             FormMsgBox(LSS(1628), 61, LS(1638, LSp), 275, 175)
         Catch ex As Exception
+            GoTo ER1
         End Try
         GoTo ER2
 ER1:

@@ -2,7 +2,8 @@ Module B_FormDataLoad
     Public Function FormDataLoad(ByVal FFF As String) As Boolean
 
         Module1_ZFile.DATpath = Application.StartupPath + FFF
-        If Module1_ZFile.DAT_Load(Module1_ZFile.DATpath, Module1_ZFile.DAT, Module1_ZFile.DATn, False, A_dim.DebugFilesave) Then
+        If Module1_ZFile.DAT_Load(Module1_ZFile.DATpath, Module1_ZFile.DAT, Module1_ZFile.DATn, False, A_dim.DebugFilesave) = False Then
+            Return False
         End If
 
         '显示字库数据到DEBUG对话

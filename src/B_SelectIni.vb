@@ -10,17 +10,17 @@ Module G_Lang语言
         Dim Xi As Integer
         Dim DATFiles As String
         ' LangFlag picks both the data file and the column of LS that gets filled; LSp keeps that
-        ' column (0 Chinese, 1 English) for OBJ_init.
+        ' column (0 English, 1 Chinese) for OBJ_init.
         If C_setting.LangFlag = True Then
             '加载中文
             DATFiles = Application.StartupPath & "\Chinese.dat"
-            Xi = 0
-            G_LangLoad.LSp = 0
+            Xi = 1
+            G_LangLoad.LSp = 1
         Else
             '加载英文
             DATFiles = Application.StartupPath & "\English.dat"
-            Xi = 1
-            G_LangLoad.LSp = 1
+            Xi = 0
+            G_LangLoad.LSp = 0
         End If
         If Module1_ZFile.DAT_Load(DATFiles, Module1_ZFile.DAT, Module1_ZFile.DATn, True, A_dim.DebugFilesave) Then
         End If

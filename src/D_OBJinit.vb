@@ -1,7 +1,7 @@
 Module D_OBJinit
     Public Function OBJ_init() As Boolean
         Dim si As Integer
-        ' si is the language column that SelectIni filled (0 Chinese, 1 English). It is also used
+        ' si is the language column that SelectIni filled (0 English, 1 Chinese). It is also used
         ' as the index of the language selector.
         si = G_LangLoad.LSp
         Dim s As String

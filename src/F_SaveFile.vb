@@ -19,12 +19,12 @@ Module F_SaveFile
             ' lines, so the other rows keep earlier content.
             SaveDatachang(F_OpenFile.WD, 0, SC.WriteBuffn - 1) '更新介面+++>DAT
             Try
-                Dim objReader1 As New System.IO.StreamWriter(.SFD.FileName)
-                For DATi As Integer = 0 To 480
-                    objReader1.WriteLine(DAT(DATi))
-                    objReader1.Flush()
-                Next
-                objReader1.Close()
+                Using objReader1 As New System.IO.StreamWriter(.SFD.FileName)
+                    For DATi As Integer = 0 To 480
+                        objReader1.WriteLine(DAT(DATi))
+                        objReader1.Flush()
+                    Next
+                End Using
                 PathLoad = .SFD.FileName
                 Runcode = True
             Catch

@@ -233,7 +233,7 @@ SetTX:
                 .PTTONSend.Checked = False
             End If
             .TextBoxID.Text = zzz
-            If WD(15, 203) And 0 Then
+            If (WD(15, 203) And 2) = 0 Then
                 .PTToffSend.Checked = False
             Else
                 .PTToffSend.Checked = True

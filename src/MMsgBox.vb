@@ -23,9 +23,13 @@ Module MMsgBox
             .StartPosition = FormStartPosition.CenterScreen
             AFMsg.Text = Title
             .PanelMSG3.Visible = False
-            ' Styles 6, 51, 52, 61, 62 and 63 move PictureBox1 out to Y 300, so it is put back
-            ' here.
+            ' Styles 6, 51, 52, 61, 62 and 63 move PictureBox1 out to Y 300 and bring PictureBox2
+            ' and Label2 in, so all three are put back here.
             .PictureBox1.Location = New Drawing.Point(14, 15)
+            .PictureBox2.Location = New Drawing.Point(14, 300)
+            .Label2.Text = ""
+            ' FormMsgBoxT may have hidden Button1.
+            .Button1.Visible = True
             ' All buttons are parked at Top 300, below the default 160-pixel height, so each style
             ' only brings in the buttons it uses.
             .BNcancel4.Top = 300
@@ -234,6 +238,15 @@ Module MMsgBox
             ' Button1 starts hidden; only styles 1, 2 and 5 show it.
             .Button1.Visible = False
             .Button1.Top = 70
+            ' What FormMsgBox brought in is put back: its other buttons, PictureBox2 and Label2.
+            .BNcancel4.Top = 300
+            .BNReTry.Top = 300
+            .BNyes.Top = 300
+            .BNno.Top = 300
+            .Button1ng.Top = 300
+            .PictureBox1.Location = New Drawing.Point(14, 15)
+            .PictureBox2.Location = New Drawing.Point(14, 300)
+            .Label2.Text = ""
 
             Select Case Style
                 ' Style 1 does not reposition Label1, so it keeps the position a previous call

@@ -14,14 +14,14 @@ Module Module1_ZFile
         Dim ALLDATA As String
         Dim DATi As Integer
         Try
-            Dim objReader1 As New System.IO.StreamReader(FileName)
-            DATi = 0
-            Do
-                AllW(DATi) = objReader1.ReadLine
-                DATi = DATi + 1
-            Loop Until AllW(DATi - 1) Is Nothing
+            Using objReader1 As New System.IO.StreamReader(FileName)
+                DATi = 0
+                Do
+                    AllW(DATi) = objReader1.ReadLine
+                    DATi = DATi + 1
+                Loop Until AllW(DATi - 1) Is Nothing
+            End Using
             Dim n As Integer = DATi - 1
-            objReader1.Close()
             If AllW(0) <> DatFirstName Then
                 Z_.MsgboxCH(LSS(1219), 16)
                 Exit Sub
@@ -57,13 +57,13 @@ Module Module1_ZFile
         Dim n As Integer
         Dim B0 As String
         Try
-            Dim objReader1 As New System.IO.StreamReader(FileName)
-            DATi = 0
-            Do
-                StrRead(DATi) = objReader1.ReadLine
-                DATi = DATi + 1
-            Loop Until StrRead(DATi - 1) Is Nothing
-            objReader1.Close()
+            Using objReader1 As New System.IO.StreamReader(FileName)
+                DATi = 0
+                Do
+                    StrRead(DATi) = objReader1.ReadLine
+                    DATi = DATi + 1
+                Loop Until StrRead(DATi - 1) Is Nothing
+            End Using
             n = DATi - 1
         Catch
             n = DATi - 1
@@ -87,20 +87,20 @@ Module Module1_ZFile
         'if pass return true ,Disp=true 上顯示
         Try
             If Dir(FileName) = Nothing Then Return False 'if file is no
-            Dim objReader1 As New System.IO.StreamReader(FileName)
-            N = 0
-            Do
-                Tnow9 = My.Computer.Clock.TickCount
-                D(N) = objReader1.ReadLine
-                Try
-                    If Disp And D(N) <> Nothing Then
-                        DSTFF(True, (D(N).ToString), 0, Savecode)  '顯示
-                    End If
-                Catch ex As Exception
-                End Try
-                N = N + 1
-            Loop Until D(N - 1) Is Nothing
-            objReader1.Close()
+            Using objReader1 As New System.IO.StreamReader(FileName)
+                N = 0
+                Do
+                    Tnow9 = My.Computer.Clock.TickCount
+                    D(N) = objReader1.ReadLine
+                    Try
+                        If Disp And D(N) <> Nothing Then
+                            DSTFF(True, (D(N).ToString), 0, Savecode)  '顯示
+                        End If
+                    Catch ex As Exception
+                    End Try
+                    N = N + 1
+                Loop Until D(N - 1) Is Nothing
+            End Using
             ' N leaves out the Nothing that ends the loop.
             N = N - 1
         Catch

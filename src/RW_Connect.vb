@@ -34,8 +34,8 @@ Module RW_Connect
             If Runcode Then Runcode = Send02(True, 0)
             Try
 
-                ' This step runs even if Send02 failed, and its result replaces Send02's.
-                Runcode = SCsend1(SC.TX6, 1, RwLatency, RWCycles, 1, "06")  '傳送.接收
+                ' This step runs only if Send02 succeeded.
+                If Runcode Then Runcode = SCsend1(SC.TX6, 1, RwLatency, RWCycles, 1, "06")  '傳送.接收
             Catch
                 Runcode = False
             End Try

@@ -2042,8 +2042,8 @@ DDD:
     End Sub
     ''' <summary>
     ''' Rebuilds CTCVV from whatever CTCD0 and CTCD1 currently hold for indices 0 to A_dim.ToneN,
-    ''' and writes each key, index and label to a text file. Key 65535 is not cleared first, so it
-    ''' keeps its old entry unless index 0 holds FF FF.
+    ''' and writes each key, index and label to a text file when it can be created. Key 65535 is
+    ''' not cleared first, so it keeps its old entry unless index 0 holds FF FF.
     ''' </summary>
     Public Sub CTCVVtoindex()
         Dim Ch As String, I As Integer
@@ -2052,22 +2052,25 @@ DDD:
             CTCVV(I) = -1
         Next
 
-        ' Any exception ends the loop without a message. If the file cannot be created, no key is
-        ' set and CTCVV stays -1 everywhere below 65535.
+        ' A file that cannot be created leaves SW Nothing; the keys are still set.
+        Dim SW As System.IO.StreamWriter = Nothing
         Try
-            Dim SW As System.IO.StreamWriter
             SW = New System.IO.StreamWriter("D:\CTCSSV1.TXT")
+        Catch ex As Exception
+        End Try
+        ' Any other exception ends the loop without a message.
+        Try
             For I = 0 To A_dim.ToneN
                 ' Same key as the CTCVV lookup: 67.0 in BCD is &H06 * 256 + &H70 = 1648. Where two
                 ' indices share a key, the later index wins.
                 B = CTCD1(I) * &H100 + CTCD0(I)
                 CTCVV(B) = I
                 Ch = "CTCVV(" & B.ToString & ")= " & I & "    '" & CTCIndex(I)
-                SW.WriteLine(Ch)
-                SW.Flush()
+                If SW IsNot Nothing Then SW.WriteLine(Ch) : SW.Flush()
             Next
         Catch ex As Exception
 
         End Try
+        If SW IsNot Nothing Then SW.Close()
     End Sub
 End Module

@@ -102,6 +102,9 @@ Module SC_Command
                     N1 = N1 + 1
                     WriteBuf(P, N1) = S2
                     S1 = Trim(Mid$(S1, N + 1, Len(S1) - N))
+                Case Else
+                    ' Any other token that is not two characters ends the sub the same way.
+                    Exit Sub
             End Select
         Loop While N <> 0
         ComD(P) = N1

@@ -88,7 +88,7 @@ Module SC_Send
             Return 1
         ElseIf RRn < RN Then
             Return 0
-        ElseIf Mid(RRss, 1, Checkss.Length) = Checkss Or Mid(RRss, 1, Checkss.Length) = 0 Then
+        ElseIf Mid(RRss, 1, Checkss.Length) = Checkss OrElse Mid(RRss, 1, Checkss.Length) = 0 Then
             Return 1
         Else
             Return 0

@@ -72,6 +72,8 @@ Module Z_
     Public Declare Function SetWindowPos Lib "user32" Alias "SetWindowPos" (ByVal hwnd As Integer, ByVal hWndInsertAfter As Integer, ByVal x As Integer, ByVal y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer) As Integer
     Public Declare Function GetWindowRect Lib "user32" Alias "GetWindowRect" (ByVal hwnd As Integer, ByRef lpRect As RECT) As Integer
     Public hHook As Integer
+    ' The hook keeps a pointer to this delegate while the box is open, so it must stay referenced.
+    Private ReadOnly HookProc As WinProc1 = AddressOf WinProc2
     ''' <summary>
     ''' CBT hook procedure; centres the message box over the main form.
     ''' </summary>
@@ -99,7 +101,7 @@ Module Z_
         tr = GetWindowLong(A.Handle, GWL_HINSTANCE)
         TM = GetCurrentThreadId()
         ' The hook must be in place on this thread before MsgBox creates its window.
-        hHook = SetWindowsHookEx(WH_CBT, AddressOf WinProc2, tr, TM)
+        hHook = SetWindowsHookEx(WH_CBT, HookProc, tr, TM)
         MsgboxCH = MsgBox(sA, B)
         A.Text = LS(1662, LSp)
     End Function

@@ -8,7 +8,7 @@ Module Ddgv
 
             '填空列表
             Dim I As Integer = .DGV.Rows.Count
-            If I = 0 Then .DGV.Rows.Add(16)
+            If I < 16 Then .DGV.Rows.Add(16 - I)
             For I = 0 To 15
                 CHac(I) = 0
                 CHacN(I) = 1

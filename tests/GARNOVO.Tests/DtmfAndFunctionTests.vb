@@ -26,9 +26,11 @@ Public Class DtmfAndFunctionTests
                        .TextBoxID.Text = "123"
                        UI.Raise(.TextBoxID, "OnLostFocus", EventArgs.Empty)
                        Assert.Equal(New Byte() {1, 2, 3, 255, 255}, Row(203, 10, 14))
+                       .PTToffSend.Checked = False
                        ReadToLoad()
                        Assert.Equal("1234", .DGV(1, 3).Value)
                        Assert.Equal("123", .TextBoxID.Text)
+                       Assert.False(.PTToffSend.Checked)
                        UI.Pump()
                        .Close()
                    End With

@@ -17,6 +17,19 @@ Public Class OptionalFeaturesTests
                    Assert.Equal(Before, UI.Image())
                    Assert.Equal(16, F.AFCH.DGV.RowCount)
                    Assert.Equal("446.00625", F.AFCH.DGV(2, 0).Value.ToString())
+
+                   F.A.OFMenuItem.PerformClick()
+                   UI.Pump()
+                   F.AFoptional.TextBox1.Focus()
+                   F.AFoptional.TextBox1.Text = ""
+                   F.AFoptional.Close()
+                   Assert.Equal(600, F.A.Height)
+                   Assert.Equal(128, F.AFCH.DGV.RowCount)
+                   F.A.OFMenuItem.PerformClick()
+                   UI.Pump()
+                   F.AFoptional.TextBox1.Text = "16"
+                   F.AFoptional.Button2.PerformClick()
+                   F.A.NewToolStripMenuItem.PerformClick()
                End Sub)
     End Sub
 
