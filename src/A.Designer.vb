@@ -39,7 +39,7 @@ Partial Class A
         Me.OFMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DTMFMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ChannelMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BathChannelMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BatchChannelMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FunctionMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToneMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ProgramMenu = New System.Windows.Forms.ToolStripMenuItem()
@@ -190,7 +190,7 @@ Partial Class A
         '
         'EditMenu
         '
-        Me.EditMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CHinfoMenuItem, Me.OFMenuItem, Me.DTMFMenuItem, Me.ChannelMenuItem, Me.BathChannelMenuItem, Me.FunctionMenuItem, Me.ToneMenuItem})
+        Me.EditMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CHinfoMenuItem, Me.OFMenuItem, Me.DTMFMenuItem, Me.ChannelMenuItem, Me.BatchChannelMenuItem, Me.FunctionMenuItem, Me.ToneMenuItem})
         Me.EditMenu.Name = "EditMenu"
         Me.EditMenu.Size = New System.Drawing.Size(43, 20)
         Me.EditMenu.Text = "编辑"
@@ -227,15 +227,15 @@ Partial Class A
         Me.ChannelMenuItem.Text = "信道编辑(&C)"
         Me.ChannelMenuItem.Visible = False
         '
-        'BathChannelMenuItem
+        'BatchChannelMenuItem
         '
-        Me.BathChannelMenuItem.Enabled = False
-        Me.BathChannelMenuItem.ImageTransparentColor = System.Drawing.Color.Black
-        Me.BathChannelMenuItem.Name = "BathChannelMenuItem"
-        Me.BathChannelMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F10
-        Me.BathChannelMenuItem.Size = New System.Drawing.Size(193, 22)
-        Me.BathChannelMenuItem.Text = "批量编辑信道(&P)"
-        Me.BathChannelMenuItem.Visible = False
+        Me.BatchChannelMenuItem.Enabled = False
+        Me.BatchChannelMenuItem.ImageTransparentColor = System.Drawing.Color.Black
+        Me.BatchChannelMenuItem.Name = "BatchChannelMenuItem"
+        Me.BatchChannelMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F10
+        Me.BatchChannelMenuItem.Size = New System.Drawing.Size(193, 22)
+        Me.BatchChannelMenuItem.Text = "批量编辑信道(&P)"
+        Me.BatchChannelMenuItem.Visible = False
         '
         'FunctionMenuItem
         '
@@ -736,7 +736,7 @@ Partial Class A
     Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
     Friend WithEvents EditMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChannelMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BathChannelMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BatchChannelMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FunctionMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ViewMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -45,7 +45,7 @@ Partial Public Class A
     End Sub
 
 
-    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Close()
     End Sub
 
@@ -69,7 +69,7 @@ Partial Public Class A
 
     End Sub
 
-    Private Sub PasteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BathChannelMenuItem.Click
+    Private Sub BatchChannelMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BatchChannelMenuItem.Click
         AFCHbatch.ShowDialog()
     End Sub
 

@@ -129,7 +129,7 @@ Public Class AFCHbatch
         Dim fzh, fzhmax, k As Integer
         Dim chj, TXFk, RXFk As Double
         Dim jiasub As Double = 1
-        Dim xxx As Double
+        Dim Offset As Double
         ' Flags 7 to 9 are only ever set to 1, so all of CHB is zeroed first to clear values from
         ' an earlier run.
         For i As Integer = 0 To 10
@@ -159,9 +159,9 @@ Public Class AFCHbatch
                     ' gets k steps, so channel 1 gets the start frequency. Example: 25.0 kHz,
                     ' increasing, start 400.00000 MHz, range 3..5 gives 400.050, 400.075 and
                     ' 400.100.
-                    xxx = chj * k / 1000.0
-                    RXFk = RXF + xxx * jiasub
-                    TXFk = TXF + xxx * jiasub
+                    Offset = chj * k / 1000.0
+                    RXFk = RXF + Offset * jiasub
+                    TXFk = TXF + Offset * jiasub
                     ' The first out-of-range frequency ends the loop. Channels already written
                     ' stay as they are.
                     If FreqRangeCheck(RXFk, CHUV) = False Then Exit For

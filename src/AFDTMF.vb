@@ -59,14 +59,14 @@ Public Class AFDTMF
 
     End Sub
 
-    Private Sub CKscanadd_CheckedChanged(sender As Object, e As EventArgs) Handles PTTONSend.CheckedChanged
+    Private Sub PTTONSend_CheckedChanged(sender As Object, e As EventArgs) Handles PTTONSend.CheckedChanged
         If Forminit = True Then Exit Sub
         ' Bit 0 of byte 15 in record 203 is the send-on-PTT-press flag. And 254 clears only that
         ' bit. For example, 3 becomes 2.
         If PTTONSend.Checked Then WD(15, 203) = WD(15, 203) Or 1 Else WD(15, 203) = WD(15, 203) And 254
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles PTToffSend.CheckedChanged
+    Private Sub PTToffSend_CheckedChanged(sender As Object, e As EventArgs) Handles PTToffSend.CheckedChanged
         If Forminit = True Then Exit Sub
         ' Bit 1 of the same byte is the send-on-PTT-release flag. And 253 clears only that bit, so
         ' the press flag keeps its value.
@@ -151,7 +151,7 @@ Public Class AFDTMF
             Case 1
                 ' Grid row r is stored in record 176 + r, the way DTMF_Default stores it: "123" is
                 ' stored as 1, 2, 3, 255, 255. A cleared cell (Nothing) leaves all five at 255.
-                DEMFtoWD(176 + RowI, EditS & "")
+                DTMFtoWD(176 + RowI, EditS & "")
 
         End Select
     End Sub

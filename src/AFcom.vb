@@ -38,7 +38,7 @@ Public Class AFcom
                 A.TSS3.Text = PortText
                 ' This drops the "COM" prefix, so "COM12" gives "12". Loading the settings adds
                 ' "COM" again.
-                SaveCompotr = Mid(PortText, 4, Len(PortText) - 3)
+                SaveComport = Mid(PortText, 4, Len(PortText) - 3)
                 Setting_Resave()
                 DSTFF(True, "回存Setting.ini , Comport=" & PortText, 0, False)
             Catch ex As Exception

@@ -3,7 +3,7 @@ Imports System.IO
 Module C_setting
     Public DatFirstName As String = "H777D-PMR"
     Public DatFirstName1 As String
-    Public SaveCompotr As String
+    Public SaveComport As String
     Public PathLong As Short
 
     Public DAT1(500) As String '(0)语系(1)回存值(COM1~3),档案前二行 
@@ -54,8 +54,8 @@ Module C_setting
                 ' The value is everything after the first "=", so "Comport = 3" gives key
                 ' "comport" and value "3".
                 ValueStr = Trim(Mid(S, EQnow + 1, (S.Length - EQnow)))
-                Dim discard As String = Trim(Mid(S, 1, EQnow - 1))
-                Select Case discard.ToLower
+                Dim KeyStr As String = Trim(Mid(S, 1, EQnow - 1))
+                Select Case KeyStr.ToLower
                     Case "path"
                         PathLoad = Trim(ValueStr)
                     Case "language"
@@ -73,18 +73,18 @@ Module C_setting
                         Try
                             ValueStr = Trim(ValueStr)
                             If ValueStr <> "" Then
-                                ' "3" gives COM3. "COM3", 0 or a negative value leave SaveCompotr
+                                ' "3" gives COM3. "COM3", 0 or a negative value leave SaveComport
                                 ' at 0 and the port unchanged.
-                                SaveCompotr = CStr(Val(ValueStr))
-                                If CDbl(SaveCompotr) > 0 Then
+                                SaveComport = CStr(Val(ValueStr))
+                                If CDbl(SaveComport) > 0 Then
                                     A.TSS3.Text = "COM" & ValueStr.ToUpper '只有这时才立即设定port,设定v=0 时已设定
                                     A.SerialPort1.PortName = "COM" & ValueStr.ToUpper '起始载入时
                                 Else
-                                    SaveCompotr = 0
+                                    SaveComport = 0
                                     A.TSS3.Text = "   "
                                 End If
                             Else
-                                SaveCompotr = 0
+                                SaveComport = 0
                             End If
 
                         Catch ex As Exception
@@ -177,7 +177,7 @@ Module C_setting
             Case 1
                 DAT1(0) = "Language = Chinese"
         End Select
-        DAT1(1) = "Comport = " & SaveCompotr
+        DAT1(1) = "Comport = " & SaveComport
         DAT1(2) = "ReadWriteLatency = " & RwLatency
         DAT1(3) = "RWTSave = " & RWTSave
 

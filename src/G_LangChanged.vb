@@ -122,9 +122,8 @@ Module G_LangChanged
             .OpenToolStripButton.Text = LS(1202, LSp)
             .SaveToolStripButton.Text = LS(1203, LSp)
             .CHeditStripButton2.Text = LS(1138, LSp)            '"编辑"
-            ' LSP and LSp are the same variable, since Visual Basic names are not case-sensitive.
-            .ToolStripREAD.Text = LS(1204, LSP)                 '"读"
-            .ToolStripWRITE.Text = LS(1205, LSP)                '"写"
+            .ToolStripREAD.Text = LS(1204, LSp)                 '"读"
+            .ToolStripWRITE.Text = LS(1205, LSp)                '"写"
 
             .SetupMenu.Text = LS(1112, LSp)                     '"配置"
             .ModelinfoMenuItem1.Text = LS(1130, LSp)            '"型号信息"
@@ -343,7 +342,7 @@ Module G_LangChanged
             .ComboBox7.Items(2) = LS(1602, LSp) '"关闭"
 
             .ComboBox8.Items(0) = LS(1603, LSp) '-113dBm
-            .ComboBox8.Items(1) = LS(1604, LSP) '-75dBm
+            .ComboBox8.Items(1) = LS(1604, LSp) '-75dBm
             .ComboBox8.Items(2) = LS(1605, LSp) '-65dBm
             .ComboBox8.Items(3) = LS(1606, LSp) '-105dBm
             .ComboBox9.Items(0) = LS(1426, LSp)

@@ -39,11 +39,11 @@ Module G_ReadToLoad更新介面控件
     Public Sub ReadToLoad()
         ' 開啟檔案_CH設定
         Try
-            Dim Freq As String, TEST As Double, runcode2 As Integer, FVDB As Byte, FREQSQ As Byte, txt1 As String
+            Dim Freq As String, TEST As Double, UV As Integer, FVDB As Byte, FREQSQ As Byte, txt1 As String
             With AFCH
                 Forminit = True
-                Dim SCUM As Integer
-                SCUM = 13
+                Dim LastColumn As Integer
+                LastColumn = 13
                 ' Only 16 channel rows are loaded. Row index, record index and grid row are the
                 ' same number.
                 For i1 = 0 To 15
@@ -70,23 +70,23 @@ Module G_ReadToLoad更新介面控件
                         DGVclearline(z)
                         Continue For
                     Else
-                        runcode = FreqRangeCheck(TEST, runcode2)
+                        runcode = FreqRangeCheck(TEST, UV)
                     End If
 
                     If Not runcode Then
 
                     End If
-                    ' FreqRangeCheck reports the matching Column1 item through runcode2. A value
+                    ' FreqRangeCheck reports the matching Column1 item through UV. A value
                     ' of -1 means no item matches, and the cell is left blank.
-                    If runcode2 = -1 Then
+                    If UV = -1 Then
                         .DGV.Item(1, z).Value = ""
                     Else
-                        .DGV.Item(1, z).Value = .Column1.Items(runcode2)
+                        .DGV.Item(1, z).Value = .Column1.Items(UV)
                     End If
 
                     ' Columns 2 to 13 become editable for a valid channel. Column 1 keeps its
                     ' read-only state.
-                    For k1 = 1 To SCUM
+                    For k1 = 1 To LastColumn
                         If k1 = 1 Then
                         Else
                             .DGV.Item(k1, z).ReadOnly = False
@@ -113,7 +113,7 @@ GetRX:
                     End Try
                     ' An out-of-range second frequency shows column 2's value. Bytes 4 to 7 in WD
                     ' are left as read.
-                    If FreqRangeCheck(TEST, runcode2) Then
+                    If FreqRangeCheck(TEST, UV) Then
                         .DGV.Item(3, z).Value = TEST
                     Else
                         .DGV.Item(3, z).Value = .DGV.Item(2, z).Value
@@ -276,10 +276,10 @@ SetTX:
         End With
         Forminit = False
 
-        ReadToLoad_optinal()
+        ReadToLoad_Optional()
     End Sub
 
-    Public Sub ReadToLoad_optinal()
+    Public Sub ReadToLoad_Optional()
         With AFoptional
             Dim texty As Byte, textz As Integer
             Forminit = True
@@ -742,7 +742,7 @@ SetTX:
     ''' This sets form controls only. WD is not touched until the controls are saved back. The
     ''' channel count of 16 matches the number of rows the loader reads.
     ''' </summary>
-    Public Sub Optinal_DefaultSetting()
+    Public Sub Optional_DefaultSetting()
         With AFoptional
             .ComboBox1.SelectedIndex = 12
             .ComboBox2.SelectedIndex = 3
@@ -870,14 +870,14 @@ SetTX:
     ''' </summary>
     Public Function WDtoSSS(ByVal Z As Integer, ByVal P1 As Integer, ByVal P2 As Integer) As String
         '自動累加轉換
-        Dim zzz As String = "", gugu As Byte
+        Dim zzz As String = "", Digit As Byte
         For i = P1 To P2
-            gugu = WD(i, Z)
-            Select Case gugu
+            Digit = WD(i, Z)
+            Select Case Digit
                 Case &HFF
                     Exit For
                 Case &H0 To &H9
-                    zzz = zzz & Chr(gugu + 48)
+                    zzz = zzz & Chr(Digit + 48)
                 Case Else
                     Exit For
             End Select

@@ -20,15 +20,15 @@ Module H_DTMF
             Forminit = False
 
             .DGV.Item(1, 0).Value = "20202"
-            DEMFtoWD(RID, "20202")
+            DTMFtoWD(RID, "20202")
 
             For ROW_i As Integer = 1 To 13
                 .DGV.Item(1, ROW_i).Value = ""
-                DEMFtoWD(RID + ROW_i, "")
+                DTMFtoWD(RID + ROW_i, "")
             Next
 
             .DGV.Item(1, 14).Value = "30303"
-            DEMFtoWD(RID + 14, "30303")
+            DTMFtoWD(RID + 14, "30303")
 
 
         End With
@@ -38,7 +38,7 @@ Module H_DTMF
     ''' All five bytes are reset to 255 first, so positions past the string's length stay 255. An
     ''' empty string leaves every byte at 255.
     ''' </summary>
-    Sub DEMFtoWD(Z As Integer, S As String)
+    Sub DTMFtoWD(Z As Integer, S As String)
         Dim XX As String
         For JJ As Integer = 0 To 4
             WD(JJ, Z) = 255

@@ -19,7 +19,7 @@ Module SC_SendHand握手
                             AFRW.Label1.Text = vbNullString
                             A.TSS3.Text = .PortName
                             ' Keeps only the text after "COM", e.g. "COM12" gives "12".
-                            SaveCompotr = Mid(.PortName, 4, Len(.PortName) - 3)
+                            SaveComport = Mid(.PortName, 4, Len(.PortName) - 3)
                             If pgv > 0 Then AFRW.PG.Value += 1
                             Return True
                         End If
@@ -43,7 +43,7 @@ Module SC_SendHand握手
                                 AFRW.Label1.Text = vbNullString
                                 ComListp = i
                                 A.TSS3.Text = ComList(i)
-                                SaveCompotr = Mid(.PortName, 4, Len(.PortName) - 3)
+                                SaveComport = Mid(.PortName, 4, Len(.PortName) - 3)
                                 AFcom.ListBox1.SelectedIndex = i
                                 If pgv > 0 Then AFRW.PG.Value += 1
                                 Return True

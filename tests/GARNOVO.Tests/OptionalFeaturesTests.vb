@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Edit > Optional Features (F6): the screen joined to its form events, and every setting it shows
-''' stored the way ReadToLoad_optinal reads it.
+''' stored the way ReadToLoad_Optional reads it.
 ''' </summary>
 Public Class OptionalFeaturesTests
     <Fact>
@@ -66,7 +66,7 @@ Public Class OptionalFeaturesTests
                        .ComboBox20.SelectedIndex = 0
                        .TextBox2.Text = ""
                        Forminit = False
-                       ReadToLoad_optinal()
+                       ReadToLoad_Optional()
                        Assert.True(.CheckBox3.Checked)
                        Assert.False(.CheckBox7.Checked)
                        Assert.Equal(2, .ComboBox26.SelectedIndex)
