@@ -36,8 +36,7 @@ Partial Public Class A
     ''' AFCH, 62 less than its height.
     ''' </summary>
     Private Sub A_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
-        Dim H As Integer = Me.Height
-        If H > 1000 Then AFCH.DGV.Height = Me.Height - 200 Else AFCH.DGV.Height = AFCH.Height - 62
+        If Me.Height > 1000 Then AFCH.DGV.Height = Me.Height - 200 Else AFCH.DGV.Height = AFCH.Height - 62
     End Sub
 
     Private Sub ExitMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenu.Click
@@ -59,9 +58,7 @@ Partial Public Class A
         Dim saveFileDialog As New SaveFileDialog
         saveFileDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         saveFileDialog.Filter = "文本文件(*.txt)|*.txt|所有文件(*.*)|*.*"
-        If saveFileDialog.ShowDialog(Me) = DialogResult.OK Then
-            Dim FileName As String = saveFileDialog.FileName
-        End If
+        saveFileDialog.ShowDialog(Me)
 
     End Sub
 
@@ -95,9 +92,7 @@ Partial Public Class A
     End Sub
 
     Private Sub ToolBarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolBarToolStripMenuItem.Click
-        Dim b As Boolean
-        b = Me.ToolBarToolStripMenuItem.Checked
-        ToolBar_visible(b)
+        ToolBar_visible(Me.ToolBarToolStripMenuItem.Checked)
     End Sub
 
     ''' <summary>
@@ -119,7 +114,6 @@ Partial Public Class A
         Me.CHeditStripButton2.Visible = b
         Me.ToolStripSeparator6.Visible = b
         Me.ToolStripREAD.Visible = b
-        Me.ToolStripWRITE.Visible = b
         Me.ToolStripWRITE.Visible = b
         Me.HelpToolStripButton.Visible = b
     End Sub

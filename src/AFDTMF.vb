@@ -10,7 +10,6 @@ Public Class AFDTMF
 
         DTMFDGV_Clear()
         OBJ_init()
-        Dim RC As Integer = DGV.Rows.Count
 
         ' Forminit is set while the 15 rows are filled, so CellValueChanged does not write the
         ' loaded text back into the buffer.
@@ -23,7 +22,7 @@ Public Class AFDTMF
 
 
         Forminit = False
-        Dim B As Boolean = BNDefault.Focus
+        BNDefault.Focus()
         LangChanged_DTMF()
         ReadToLoad()
 
@@ -204,7 +203,6 @@ Public Class AFDTMF
     Private Sub TextBox1_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
 
 
-        Dim KeyChr As Char = e.KeyChar
         Select Case e.KeyChar
             Case vbBack, "_", "(", ")", "-", "A" To "Z", "0" To "9", "a" To "z" '如果是对话框的话下划线是二换一的.
             Case Chr(13) '回车.

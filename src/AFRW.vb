@@ -101,7 +101,6 @@ Public Class AFRW
         Me.Close()
     End Sub
     Function WriteToRadio() As Boolean
-        Dim wb() As Byte = {&H6, &H53, 0, 0, &H40}
         WriteToRadio = True
 
         Try
@@ -109,9 +108,6 @@ Public Class AFRW
         Catch
             RunNG = True
         End Try
-        If RunNG = True Or Runcode = False Then
-
-        End If
         COMclose()
         Return Runcode
     End Function
@@ -126,8 +122,7 @@ Public Class AFRW
         Return Runcode
     End Function
     Function ReadFromRadio() As Boolean
-        Dim ADDRA, cnt As Integer
-        Dim s, w As String
+        Dim cnt As Integer
         Dim rb() As Byte = {&H6, &H53, 0, 0, &H40}
         ReadFromRadio = True
         PG.Maximum = 99
@@ -145,8 +140,6 @@ Public Class AFRW
             ' The first block uses ReadAddr0 and must come back as exactly 68 bytes; every later
             ' block must be 69 bytes.
             If SCsend1(ReadAddr0, 4, RwLatency + 40, RWCycles, 68, "") = False Then Runcode = False
-            w = WWss
-            s = RRss
             If RRn <> 68 Then Runcode = False
 
         Catch
@@ -166,16 +159,12 @@ Public Class AFRW
         For cnt = 2 To 96
             If cnt > 4 And cnt <= 32 Or (cnt > 68) And cnt <= 96 Then Continue For
 
-            ADDRA = (cnt - 1) * 4
-
             ' The block address is (cnt - 1) * 64, split into high and low byte; for cnt = 33 that
             ' is 2048, giving 8 and 0.
             rb(2) = ((cnt - 1) * 64) \ 256
             rb(3) = ((cnt - 1) * 64) Mod 256
             Try
                 If SCsend1(rb, 5, RwLatency + 40, RWCycles, 69, "") = False Then Runcode = False
-                w = WWss
-                s = RRss
                 If RRn = 69 Then
                     ' Each 69-byte reply fills four WD columns starting at (cnt - 1) * 4, so block
                     ' 33 fills columns 128 to 131.

@@ -8,8 +8,7 @@ Public Class AFother
         ComboBox2.SelectedIndex = 0
     End Sub
     Private Sub AFother_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        Dim SS1 As Boolean
-        SS1 = Button1.Focus()
+        Button1.Focus()
         OtherRmsg.Text = ""
     End Sub
 
@@ -168,9 +167,7 @@ Public Class AFother
         End If
     End Sub
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        Dim kk As Integer
-        kk = ComboBox1.SelectedIndex
-        Select Case kk
+        Select Case ComboBox1.SelectedIndex
             Case 0
                 Label5.Text = "136 - 174"
                 TextBox1.Text = 136
@@ -182,9 +179,7 @@ Public Class AFother
         End Select
     End Sub
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
-        Dim kk As Integer
-        kk = ComboBox2.SelectedIndex
-        Select Case kk
+        Select Case ComboBox2.SelectedIndex
             Case 0
                 Label6.Text = "350 - 390"
                 TextBox3.Text = 350
@@ -320,7 +315,6 @@ Public Class AFother
             For I As Integer = 0 To 15
                 W1EE0(I + 4) = rr(I + 36)
             Next I
-            Dim ffrr As String = Array_string(W1EE0, 0, 19)
             ROtherAddr(1) = &HE : ROtherAddr(2) = &H40 '读取第2行
             If Not SCsend1(ROtherAddr, 4, RwLatency, RWCycles, &H44, "") Then Runss = "握手命令失败 " & RRss & WWss : GoTo ER1
             DSTFF(True, ">> " & WWss & "  << " & RRss & "  T" & TT1, Tnow9, False)
@@ -345,16 +339,12 @@ Public Class AFother
             Else
                 CheckBox2.Checked = 1
             End If
-            Dim kk As Byte, mmHx As String
-            kk = W1FC0(6)
-            mmHx = NUMtoHEX(kk)
-            TextBox1.Text = "1" & NUMtoHEX(kk)
-            kk = W1FC0(8)
-            TextBox2.Text = ("1" & NUMtoHEX(kk))
-            kk = W1FC0(11)
+            Dim mmHx As String
+            TextBox1.Text = "1" & NUMtoHEX(W1FC0(6))
+            TextBox2.Text = "1" & NUMtoHEX(W1FC0(8))
             ' Rebuilds the low limit as the hundreds digit from W1FC0(10) followed by the BCD byte
             ' W1FC0(11), the reverse of TextBox3_Leave.
-            mmHx = W1FC0(10).ToString & NUMtoHEX(kk)
+            mmHx = W1FC0(10).ToString & NUMtoHEX(W1FC0(11))
             ' A low limit under 400 ticks the dual-band option. The above-480 option follows
             ' W1FC0(15).
             If CInt(mmHx) < 400 Then
@@ -407,7 +397,7 @@ ER2:
         PanelBN.Enabled = True
         ' PG.Value is 0 only after the failure path, so focus returns to Read only on success.
         If PG.Value <> 0 Then
-            Dim SS1 As Boolean = Button1.Focus()
+            Button1.Focus()
         End If
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click   '写入
@@ -429,11 +419,10 @@ ER2:
             Sleep(200)
             Runcode = SCsend1(W1EE0, &H14, RwLatency, RWCycles, 1, "06") And Runcode '校正参数
             DSTFF(True, " 握手 >> " & WWss & "  << " & RRss & "  T" & TT1, Tnow9, False)
-            Dim ADDrr As Integer = &HE50
             ' ReDim without Preserve empties WW and sizes it to 21 elements (0..&H14) before
             ' WriteLine.
             ReDim WW(&H14)
-            If Not WriteLine(ADDrr, &HE5, True) Then GoTo ER1
+            If Not WriteLine(&HE50, &HE5, True) Then GoTo ER1
             If Runcode Then
                 PG.Value = PG.Maximum
                 Runcode = SCsend1(TX45, 1, RwLatency, RWCycles, 1, "")
@@ -457,12 +446,11 @@ ER1:
         A.TSS2.Text = LS(1644, LSp)
         FormMsgBox(LSS(1628), 61, LS(1644, LSp), 275, 175)
         PG.Visible = False
-        PG.Visible = False
         OtherRmsg.Text = ""
 ER2:
         PanelBN.Enabled = True
         If PG.Visible Then
-            Dim SS1 As Boolean = Button3.Focus()
+            Button3.Focus()
         End If
     End Sub
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged   'U185

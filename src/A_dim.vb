@@ -16,9 +16,6 @@ Module A_dim
     Public BandP As Integer
     Public CHUV As Integer
 
-    ''' <summary>
-    ''' Setting_Resave builds this same path on its own, so renaming the file means changing both.
-    ''' </summary>
     Public SettingPath As String = Application.StartupPath & "\" & ProgName & ".ini"
     Public Forminit As Boolean
     Public RunNG As Boolean

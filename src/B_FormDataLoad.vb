@@ -8,7 +8,6 @@ Module B_FormDataLoad
 
         '显示字库数据到DEBUG对话
         For i As Integer = 0 To Module1_ZFile.DATn - 1
-            Dim line As String = Z_sub.Vss(i, 4) + Z_sub.Vss(4 + i, 4) + Module1_ZFile.DAT(i)
             ' Each loaded line is echoed to the debug display with its index in front.
             Z_disp.DSTFF(True, Z_sub.Vss(i, 4) + " " + Module1_ZFile.DAT(i), 0, False)
         Next

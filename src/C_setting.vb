@@ -30,19 +30,15 @@ Module C_setting
     Public CHMAX As Integer
 
     Sub SettingINI_set()
-        Dim DTFBool As Boolean
         Dim S As String
-        Dim Installfile As String
         Dim ValueStr As String
         Dim LenVB As Integer
         Dim EQnow As Integer
         Dim EQ2now As Integer
 
         Try
-            DTFBool = DAT_Load(SettingPath, SetLang, FileLong, True, False)
-
+            DAT_Load(SettingPath, SetLang, FileLong, True, False)
         Catch ex As Exception
-            DTFBool = False
         End Try
 
         ' Keys match without case after trimming. Lines without "=" and unknown keys are skipped,
@@ -98,7 +94,6 @@ Module C_setting
                         ' Both brackets are needed: "x [abc] y" gives DatFirstName "ABC" and
                         ' DatFirstName1 "[ABC]".
                         If LenVB > 0 And EQ2now > 0 Then
-                            Installfile = Mid(ValueStr, LenVB + 1, EQ2now - 1 - LenVB).ToUpper
                             DatFirstName = Mid(ValueStr, LenVB + 1, EQ2now - 1 - LenVB).ToUpper
                             DatFirstName1 = "[" & DatFirstName & "]"
                             Forminit = True
@@ -166,8 +161,7 @@ Module C_setting
     End Sub
 
     Sub Setting_Resave()
-        Dim f As String = Application.StartupPath & "\" & ProgName & ".ini"
-        Dim sw As New StreamWriter(f)
+        Dim sw As New StreamWriter(SettingPath)
 
         ' Overwrites the file with DAT1(0) to DAT1(FileLong - 1). Only the first four are set
         ' here; SetLang(13) is not written.

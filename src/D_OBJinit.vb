@@ -24,10 +24,6 @@ Module D_OBJinit
             Next
         End With
 
-        'AFCH 1511-1512
-        With AFCH
-        End With
-
         'AFCdit
         With AFCHedit
             .CBwn.Items.Clear()

@@ -5,7 +5,6 @@ Module F_OpenFile
     Public WD(16, 1000) As Byte
 
     Public Sub File_Opena()
-        Dim FileName As String
         With A.OFD
             .FileName = ""
             .InitialDirectory = "C:\"
@@ -17,7 +16,6 @@ Module F_OpenFile
             Else
                 Exit Sub
             End If
-            FileName = .FileName
             File_Open1(.FileName)
         End With
     End Sub
@@ -35,9 +33,7 @@ Module F_OpenFile
         Dim BB As Byte
         Dim Jj As Integer
         Dim DATi As Integer
-        Dim xx As Byte
         Dim FF As Integer = 0
-        Dim aa As Integer
         Try
             If DAT_Load(FileName, DAT, DATn, False, DebugFilesave) Then ' NO DISP
             End If
@@ -69,11 +65,9 @@ Module F_OpenFile
                     Num = Num + 1
                 Loop Until Wi = 0
             Next
-            xx = WD(3, 2)
             ReadToLoad()
             Runcode = True
         Catch
-            aa = Num
             Z_.MsgboxCH(LSS(1220), 16)
             Runcode = False
         End Try
@@ -89,10 +83,9 @@ Module F_OpenFile
     Public Sub WD_NouseToFF()
         Dim iii As Integer
         For j0 As Integer = 0 To CHMAX - 1 '32
-            iii = CH1p + j0 * 1
+            iii = CH1p + j0
             If WD(4, iii) = 255 And WD(5, iii) = 255 And WD(6, iii) = 255 And WD(7, iii) = 255 Then
                 WD_setvalue(iii, 8, 16, 255)
-                Dim A1 As Boolean = False
             End If
         Next
     End Sub

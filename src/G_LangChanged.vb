@@ -11,8 +11,7 @@ Module G_LangChanged
         End If
         Forminit = False
         LangFlag = BL
-        ' This must be set before LangChanged runs, because every relabel routine copies
-        ' G_LangLoad.LSp into a local at entry.
+        ' This must be set before LangChanged runs, because every relabel routine reads it.
         LSp = P
         Call LangChanged()
         ' ReadToLoad runs after the option lists are refilled. That way values are put back into
@@ -32,11 +31,9 @@ Module G_LangChanged
         End If
     End Sub
     ''' <summary>
-    ''' Relabels the DTMF dialog. The local LSp shadows the module-level name, so this routine
-    ''' always uses the stored index, never a caller's value.
+    ''' Relabels the DTMF dialog.
     ''' </summary>
     Public Sub LangChanged_DTMF()
-        Dim LSp As Integer = G_LangLoad.LSp
         With AFDTMF
             .Text = LS(1663, LSp)
             .GroupBox2.Text = LS(1664, LSp) '"解码"
@@ -55,7 +52,6 @@ Module G_LangChanged
     ''' Relabels the channel grid headers and the window title.
     ''' </summary>
     Public Sub LangChanged_CH()
-        Dim LSp As Integer = G_LangLoad.LSp
         With AFCH
             ' Column 0 is the only header that goes through LSS instead of LS with the language
             ' index.
@@ -92,7 +88,6 @@ Module G_LangChanged
         Call LangChanged_DTMF()
         Call LangChanged_CH()
 
-        Dim LSp As Integer = G_LangLoad.LSp
         With A
             .Text = LS(1662, LSp)
 

@@ -39,25 +39,20 @@ Module G_ReadToLoad更新介面控件
     Public Sub ReadToLoad()
         ' 開啟檔案_CH設定
         Try
-            Dim Freq As String, TEST As Double, UV As Integer, FVDB As Byte, FREQSQ As Byte, txt1 As String
+            Dim Freq As String, TEST As Double, UV As Integer, FVDB As Byte, FREQSQ As Byte
             With AFCH
                 Forminit = True
                 Dim LastColumn As Integer
                 LastColumn = 13
-                ' Only 16 channel rows are loaded. Row index, record index and grid row are the
-                ' same number.
-                For i1 = 0 To 15
-                    Dim z, DFI As Integer
-                    z = i1
-                    DFI = i1
-                    If WDCheckFF(i1, 0, 3) Then
+                ' Only 16 channel rows are loaded; WD row z fills grid row z.
+                For z = 0 To 15
+                    If WDCheckFF(z, 0, 3) Then
                         '判斷WD內容是否0xFF
                         DGVclearline(z)
                         Continue For
                     End If
-                    Freq = RDtoFreq(DFI, 3, 0)
+                    Freq = RDtoFreq(z, 3, 0)
 
-                    txt1 = 1
                     .DGV.Rows(z).Cells(0).Style.BackColor = AFCH_ChannelNo_backcolor
                     Try
                         ' Freq is text, so a non-numeric string throws here. TEST = 0 then treats
@@ -73,9 +68,6 @@ Module G_ReadToLoad更新介面控件
                         runcode = FreqRangeCheck(TEST, UV)
                     End If
 
-                    If Not runcode Then
-
-                    End If
                     ' FreqRangeCheck reports the matching Column1 item through UV. A value
                     ' of -1 means no item matches, and the cell is left blank.
                     If UV = -1 Then
@@ -94,7 +86,7 @@ Module G_ReadToLoad更新介面控件
                     Next
                     .DGV.Item(2, z).Value = TEST
                     CHac(z) = 1
-                    Freq = RDtoFreq(DFI, 7, 4)
+                    Freq = RDtoFreq(z, 7, 4)
                     ' A second frequency that is all 0xFF or all zero, in 8 or 6 digits, counts as
                     ' not set. Column 2 is copied to column 3, and bytes 0 to 3 are copied into
                     ' bytes 4 to 7 so the image matches the grid.
@@ -105,7 +97,6 @@ Module G_ReadToLoad更新介面控件
                         Next
                         GoTo SetTX
                     End If
-GetRX:
                     Try
                         TEST = Freq / CHdotN
                     Catch ex As Exception
@@ -127,16 +118,16 @@ SetTX:
                     ' as they were. The rest of the row still loads.
                     Try
                         Forminit = True
-                        .DGV.Item(4, z).Value = CTCSStoSS(&H8, DFI)
-                        .DGV.Item(5, z).Value = CTCSStoSS(&HA, DFI)
+                        .DGV.Item(4, z).Value = CTCSStoSS(&H8, z)
+                        .DGV.Item(5, z).Value = CTCSStoSS(&HA, z)
                     Catch ex As Exception
 
                     End Try
 
                     ' Byte 0x0E flags are bit 0 for column 6, bit 2 for column 11 and bit 1 for
                     ' column 12.
-                    .DGV.Item(6, z).Value = .Column6.Items(WD(&HE, i1) And 1)
-                    FVDB = WD(&HF, i1)
+                    .DGV.Item(6, z).Value = .Column6.Items(WD(&HE, z) And 1)
+                    FVDB = WD(&HF, z)
                     FREQSQ = 0
                     ' Bit 6 of byte 0x0F is inverted: a clear bit selects item 1 of column 7.
                     If FVDB And &H40 Then
@@ -181,23 +172,23 @@ SetTX:
                     End Try
                     Try
 
-                        .DGV.Item(11, z).Value = .Column11.Items((WD(&HE, i1) And 4) \ 4)
+                        .DGV.Item(11, z).Value = .Column11.Items((WD(&HE, z) And 4) \ 4)
                     Catch ex As Exception
                         .DGV.Item(11, z).Value = .Column11.Items(0)
 
                     End Try
                     Try
 
-                        .DGV.Item(12, z).Value = .Column12.Items((WD(&HE, i1) And 2) \ 2)
+                        .DGV.Item(12, z).Value = .Column12.Items((WD(&HE, z) And 2) \ 2)
                     Catch ex As Exception
                         .DGV.Item(12, z).Value = .Column12.Items(0)
                         ' On failure the whole of byte 0x0E is zeroed. This includes bit 0 (column
                         ' 6) and bit 2 (column 11), which were already shown from the old value.
-                        WD(&HE, i1) = 0
+                        WD(&HE, z) = 0
 
                     End Try
 
-                    .DGV.Item(13, z).Value = Ddgv.CHname(256 + i1)
+                    .DGV.Item(13, z).Value = Ddgv.CHname(256 + z)
 
                     ' After loading, the frequency columns (2 and 3) and columns 6 and 7 are
                     ' locked and greyed.
@@ -232,7 +223,6 @@ SetTX:
             Else
                 .PTTONSend.Checked = False
             End If
-            .TextBoxID.Text = zzz
             If (WD(15, 203) And 2) = 0 Then
                 .PTToffSend.Checked = False
             Else
@@ -257,10 +247,9 @@ SetTX:
         End With
         With AFDTMF
             'DTMF表列DGV
-            Dim conutlen As Integer, txt2 As String
+            Dim txt2 As String
             Forminit = True
             DTMFDGV_Clear()
-            conutlen = .DGV.Rows.Count
             Forminit = True
             Try
                 ' The 15 DTMF codes sit in rows 176 to 190, at most 5 digits each from bytes 0 to

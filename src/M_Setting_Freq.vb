@@ -6,7 +6,6 @@ Module M_Setting_Freq
     ''' </summary>
     Public Sub FreqVHF()
         With AFmodel.CBfreq
-            Dim ssp As Integer = .SelectedIndex
             .Items.Clear()
             .Items.Add("136 - 150MHz")
             .Items.Add("136 - 174MHz")
@@ -33,7 +32,6 @@ Module M_Setting_Freq
 
     Public Sub FreqUHF()
         With AFmodel.CBfreq
-            Dim ssp As Integer = .SelectedIndex
             .Items.Clear()
 
             .Items.Add("350 - 370MHz")

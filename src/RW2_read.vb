@@ -27,9 +27,7 @@ Module RW2_read
                 AFRW.PG.Value = AFRW.PG.Maximum
                 Runcode = Disconnect()  '---- 退出链接 ---------
                 Application.DoEvents()
-                Dim KeyNow As Integer
                 Call FormMsgBox(LS(1432, LSp), 2, LS(1418, LSp), 300, 160)
-                KeyNow = MsgKey
                 Return True
             End If
         End If
@@ -43,8 +41,6 @@ Module RW2_read
     End Function
     '============================================================
     Public Function ReadWTdata(ByVal disp As Boolean) As Boolean
-        Dim LL As String
-        Dim LL1 As String
         Dim DW As Integer
         '-------------- 默认读入 4
         '  如出错，不重复读 -----   第一次读入，出错 退出 ----
@@ -52,15 +48,11 @@ Module RW2_read
 
         ' When WriteBuffn is 0, nothing is sent and the incoming Runcode is returned.
         For DW = 0 To WriteBuffn - 1
-            LL = ""
-            LL1 = ""
             Try
                 For AB As Integer = 0 To 3
                     ADDR(AB) = ReadAddr(DW, AB)                       ' '11-16
                 Next
                 If Not SCsend1(ADDR, 4, RwLatency, RWCycles, 12, "") Then Runcode = False ' ACK # 11-16
-                LL = WWss
-                LL1 = RRss
                 If RRn <> 12 Then Runcode = False
                 If Not Runcode Then
                     If disp Then DSTFF(Runcode, ">>" & WWss & " ,<<" & RRss, Tnow9, False)

@@ -66,17 +66,13 @@ Module RW2_write
         ReDim WW(20) ' 拟急用
         Dim K As Integer
         Dim I As Integer
-        Dim LI As String
 
         AFRW.PG.Maximum = 314    '  88+6 +  16+134+ (33+33=66) = 244 + 70
         For K = 0 To 15
             I = K * 16
             '-----------------------------------
             If CHac(K) = 0 And K > 0 Then        ' CHac(K) = 0--------FF行 开始地址取最后一行内容 '6-22
-                If Not WriteFF(I, disp) Then
-                    LI = ">>" & WWss & " ,<<" & RRss & "  ," & CStr(RRn) & " #" & CStr(TT1)
-                    GoTo WriteEnd
-                End If
+                If Not WriteFF(I, disp) Then GoTo WriteEnd
             Else
                 If Not WriteLine(I, K, disp) Then GoTo WriteEnd
             End If

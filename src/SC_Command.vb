@@ -14,9 +14,8 @@ Module SC_Command
     Public Sub CommandLoad()
 
         U_uart.TIMEREAD = 400000 ' 读出的超时时间
-        Dim N, N1, N2 As Integer
+        Dim N, N1 As Integer
 
-        N2 = A_dim.Handsk.Length
         '初始化写数组
 
         For N = 0 To 31

@@ -83,7 +83,6 @@ Module SC_Send
             End Try
         End If
 
-        ComP = Nothing
         If Checkss = "" Then
             Return 1
         ElseIf RRn < RN Then
@@ -136,7 +135,6 @@ Module SC_Send
         Catch ex As Exception
             Return 0
         End Try
-        ComP = Nothing
         Return RRcheck
     End Function
 
