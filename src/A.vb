@@ -8,7 +8,7 @@ Partial Public Class A
     ''' two grids are cleared and is reset before FormLoad runs.
     ''' </summary>
     Private Sub A_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Me.Text = "H777D-PMR" + " Series Program Software."
+        Me.Text = ProgName + " Series Program Software."
         AFoptional.MdiParent = Me
         AFother.MdiParent = Me
         AFDTMF.MdiParent = Me

@@ -18,11 +18,11 @@ Public Class AFCHbatch
         RadioButton3.Checked = True
         ComboBox1.SelectedIndex = 0
         UPCHno.Value = 1
-        UPCHNomax.Value = 16
+        UPCHNomax.Value = CHnum
         UPCHno.Minimum = 1
         UPCHNomax.Minimum = 1
-        UPCHno.Maximum = 16
-        UPCHNomax.Maximum = 16
+        UPCHno.Maximum = CHnum
+        UPCHNomax.Maximum = CHnum
     End Sub
 
 #Region "起始接收频率相关"
@@ -98,8 +98,8 @@ Public Class AFCHbatch
         ' range to 1..16.
         UPCHno.Value = 1
         UPCHNomax.Minimum = 1
-        UPCHNomax.Maximum = 16
-        UPCHNomax.Value = 16
+        UPCHNomax.Maximum = CHnum
+        UPCHNomax.Value = CHnum
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged

@@ -3,7 +3,7 @@ Public Class AFabout
     Private Sub AFabout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Overrides the designer's title on every load.
-        Text = "H777D-PMR"
+        Text = ProgName
         ' Value 1 gives the Chinese texts; any other value falls back to English.
         If LSp = 1 Then
             LB1.Text = "H777D-PMR 系列编程软件"

@@ -32,7 +32,7 @@ Public Class AFother
             ' Only characters from space to Chr(127), backspace and Enter pass. Any other
             ' character clears the whole entry after the message.
             If (ss1 >= " ") And (ss1 <= Chr(127)) Or (ss1 = Chr(8)) Or (ss1 = Chr(13)) Then Continue For
-            MsgBox(LSS(1448), , "H777D-PMR")
+            MsgBox(LSS(1448), , ProgName)
             TextStr = ""
             n = Len(TextStr)
             Exit For
@@ -63,7 +63,7 @@ Public Class AFother
         For i = 1 To n
             ss1 = Mid(TextStr, i, 1)
             If (ss1 >= " ") And (ss1 <= Chr(127)) Or (ss1 = Chr(8)) Or (ss1 = Chr(13)) Then Continue For
-            MsgBox(LSS(1448), , "H777D-PMR")
+            MsgBox(LSS(1448), , ProgName)
             TextStr = ""
             n = Len(TextStr)
             Exit For
@@ -129,7 +129,7 @@ Public Class AFother
         For i = 1 To n
             ss1 = Mid(TextStr, i, 1)
             If (ss1 >= "1") And (ss1 <= "9") Or (ss1 = Chr(8)) Or (ss1 = Chr(13)) Then Continue For
-            MsgBox(LSS(1448), , "H777D-PMR") '字符错误
+            MsgBox(LSS(1448), , ProgName) '字符错误
             TextStr = ""
             n = Len(TextStr)
             Exit For

@@ -15,12 +15,11 @@ Module F_SaveFile
                 Return True
             End If
 
-            ' Only DAT rows 0 to WriteBuffn-1 are refreshed. The loop below always writes 481
-            ' lines, so the other rows keep earlier content.
+            ' WD rows 0 to WriteBuffn-1 become the DAT lines that are written.
             SaveDatachang(F_OpenFile.WD, 0, SC.WriteBuffn - 1) '更新介面+++>DAT
             Try
                 Using objReader1 As New System.IO.StreamWriter(.SFD.FileName)
-                    For DATi As Integer = 0 To 480
+                    For DATi As Integer = 0 To SC.WriteBuffn - 1
                         objReader1.WriteLine(DAT(DATi))
                         objReader1.Flush()
                     Next

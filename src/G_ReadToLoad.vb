@@ -23,7 +23,7 @@ Module G_ReadToLoad更新介面控件
 
                 ' The paired row Z + 256, bytes 0 to 11, is blanked along with the channel. The
                 ' loader reads the channel name from the same offset (256 + channel).
-                For kk = 0 To 11
+                For kk = 0 To CHnameLen - 1
                     WD(kk, Z + 256) = &HFF
 
                 Next
@@ -45,7 +45,7 @@ Module G_ReadToLoad更新介面控件
                 Dim LastColumn As Integer
                 LastColumn = 13
                 ' Only 16 channel rows are loaded; WD row z fills grid row z.
-                For z = 0 To 15
+                For z = 0 To CHnum - 1
                     If WDCheckFF(z, 0, 3) Then
                         '判斷WD內容是否0xFF
                         DGVclearline(z)
@@ -742,7 +742,7 @@ SetTX:
             .CheckBox11.Checked = False
             .RadioButton1.Checked = True
             .RadioButton2.Checked = False
-            .TextBox1.Text = 16
+            .TextBox1.Text = CHnum
             .CheckBox1.Checked = True
             .CheckBox2.Checked = True
             .ComboBox6.SelectedIndex = 2

@@ -23,12 +23,12 @@ Module H_ReadToLoad
                 ' Codes below 0 or above 2000 + DCSnn*2 show as "OFF". A failed lookup in the
                 ' Catch below also shows "OFF".
                 Case Is < 0, Is > 2000 + (DCSnn * 2)
-                    Return "OFF"
+                    Return CTCoff
                 Case Else
                     Return CTCIndex(VV)
             End Select
         Catch ex As Exception
-            Return "OFF"
+            Return CTCoff
         End Try
     End Function
 

@@ -67,8 +67,8 @@ Module RW2_write
         Dim K As Integer
         Dim I As Integer
 
-        AFRW.PG.Maximum = 314    '  88+6 +  16+134+ (33+33=66) = 244 + 70
-        For K = 0 To 15
+        AFRW.PG.Maximum = PGmaxRead    '  88+6 +  16+134+ (33+33=66) = 244 + 70
+        For K = 0 To CHnum - 1
             I = K * 16
             '-----------------------------------
             If CHac(K) = 0 And K > 0 Then        ' CHac(K) = 0--------FF行 开始地址取最后一行内容 '6-22

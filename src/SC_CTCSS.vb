@@ -43,7 +43,6 @@ Module SC_CTCSS
     ''' </summary>
     Public Sub CTCSS_INIT2()
         Dim A As Integer, Ctcint As Integer, Dcsint As Integer
-        Dim CTCssd0 As Byte, DCSssD0 As Byte, CTCssd1 As Byte, DCSssD1 As Byte
 
         ' This must run first: it sets A_dim.CTCSSnn to 50, which places the first code right
         ' after the last tone, at index 51.
@@ -53,7 +52,7 @@ Module SC_CTCSS
         ' label written here (260).
         DCS_init2(CTCIndex, A_dim.CTCSSnn + 1)
 
-        For CTCint = 1 To 50
+        For CTCint = 1 To A_dim.CTCSSnn
             ' The label text is converted implicitly and multiplied, giving the tone in tenths, so
             ' "67.0" becomes 670. CInt rounds to the nearest integer, so a product that lands a
             ' hair off a whole number still yields the intended tenths.
@@ -72,9 +71,9 @@ Module SC_CTCSS
         ' takes A directly, so DCSnn * 2 must stay at or below 255 or the conversion to Byte
         ' overflows.
         For A = 1 To A_dim.DCSnn * 2
-            CTCD0(50 + A) = A
-            CTCD1(50 + A) = 0
-            CTCVV(A) = 50 + A
+            CTCD0(A_dim.CTCSSnn + A) = A
+            CTCD1(A_dim.CTCSSnn + A) = 0
+            CTCVV(A) = A_dim.CTCSSnn + A
         Next
 
         ' Each combo gets CTCIndex(0..ToneN) in order, so a selected position is the list index
@@ -115,15 +114,13 @@ Module SC_CTCSS
                 .ComboBox16.Items.Add(CTCIndex(A))
             Next
         End With
-
-        CTCssd0 = CTCD0(2000 + 210)
     End Sub
     ''' <summary>
-    ''' Labels for the 50-tone layout. Index 0 is the literal "OFF" here, not the localized text
+    ''' Labels for the 50-tone layout. Index 0 is CTCoff here, not the localized text
     ''' that CTCSS_INIT uses.
     ''' </summary>
     Public Sub CTCSS_dataInit2()
-        CTCIndex(0) = "OFF"
+        CTCIndex(0) = CTCoff
         CTCIndex(1) = "67.0"
         CTCIndex(2) = Format(69.3, "0.0")
         CTCIndex(3) = Format(71.9, "0.0")
@@ -187,7 +184,6 @@ Module SC_CTCSS
         Dim A As Integer, V As Integer
         Dim B As Single, L As Integer, U As Byte
         Dim D As Integer, E As Integer
-        Dim CTCssd0 As Byte, DCSssD0 As Byte, CTCssd1 As Byte, DCSssD1 As Byte
 
         ' This is the last list index: 2000 tones plus the normal and inverted codes, which is
         ' 2210 with 105 codes. A_dim.DCSnn is read here before DCS_init0 sets it below, so it must
@@ -284,8 +280,6 @@ Module SC_CTCSS
                 .ComboBox37.Items.Add(CTCIndex(A))
             Next
         End With
-
-        CTCssd0 = CTCD0(2000 + 210)
     End Sub
     ''' <summary>
     ''' Writes 105 normal labels at DD(P) to DD(P + 104) and the inverted ones at DD(P + 105) to

@@ -260,7 +260,7 @@ Module Z_sub
     Public Sub DGV_cls()
         With AFCH
             Dim Kp As Integer
-            For cp = 0 To 15
+            For cp = 0 To CHnum - 1
                 .DGV.Item(1, cp).Value = ""
                 Kp = cp + 1
                 ' Each grid row owns two WD columns: row 0 uses 3 and 4, row 15 uses 33 and 34.

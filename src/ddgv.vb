@@ -8,8 +8,8 @@ Module Ddgv
 
             '填空列表
             Dim I As Integer = .DGV.Rows.Count
-            If I < 16 Then .DGV.Rows.Add(16 - I)
-            For I = 0 To 15
+            If I < CHnum Then .DGV.Rows.Add(CHnum - I)
+            For I = 0 To CHnum - 1
                 CHac(I) = 0
                 CHacN(I) = 1
                 .DGV.Rows(I).Height = 21
@@ -31,7 +31,7 @@ Module Ddgv
                 For J = 0 To 15
                     WD(J, I) = 255
                 Next
-                For J = 0 To 11
+                For J = 0 To CHnameLen - 1
                     WD(J, I + 256) = 255
                 Next
             Next
@@ -66,7 +66,7 @@ Module Ddgv
                 For J = 0 To 15
                     WD(J, I) = 255
                 Next
-                For J = 0 To 11
+                For J = 0 To CHnameLen - 1
                     WD(J, I + 256) = 255
                 Next
             Next
@@ -75,7 +75,7 @@ Module Ddgv
     End Sub
     Public Function CHname(Z As Integer) As String
         CHname = ""
-        Dim CS(11) As Byte
+        Dim CS(CHnameLen - 1) As Byte
         Try
             Dim K As Byte = 0
             For I = 0 To CHnameLen - 1
