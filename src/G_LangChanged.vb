@@ -327,7 +327,7 @@ Module G_LangChanged
             ' Index n holds n seconds: index 0 is the off text, index 3 is "3s", and index 10 is
             ' "10s", giving 11 entries in all. The "s" suffix is not translated.
             For n As Integer = 1 To 10
-                .ComboBox5.Items.Add(CStr(n) & "s")
+                .ComboBox5.Items.Add(n & "s")
             Next
             .ComboBox6.Items(0) = LS(1600, LSp) '"误码率10%"
             .ComboBox6.Items(1) = LS(1601, LSp) '"误码率5%"

@@ -15,12 +15,9 @@ Module RW_SendStart
         Dim WW2(0) As Byte
         Dim WW3(0) As Byte
         Dim WW6(0) As Byte
-        Dim RR(3) As Byte
 
         MiMa = True
         SendStart = True
-        ttss = ""
-        Lip = 0
         '----------------------------------
         ' 0=55 1=TT1 2=II 3=Data
         For Lip = 0 To 6
@@ -81,7 +78,6 @@ Module RW_SendStart
             End If
             ReDim RRW(RRn - 1)
             A.SerialPort1.Read(RRW, 0, RRn)  ' 06
-            Lip = UBound(RRW)
             ' Any byte other than 6 ends the handshake with False.
             If RRW(0) = 6 Then
                 SendStart = True

@@ -181,8 +181,8 @@ Module SC_CTCSS
     ''' leaves alone.
     ''' </summary>
     Public Sub CTCSS_INIT()
-        Dim A As Integer, V As Integer
-        Dim B As Single, L As Integer, U As Byte
+        Dim A As Integer
+        Dim B As Single, L As Integer
         Dim D As Integer, E As Integer
 
         ' This is the last list index: 2000 tones plus the normal and inverted codes, which is

@@ -47,7 +47,7 @@ Module SC_Send
 
         Try
             ' When DAT3 overflows, the catch restarts RWCount at 0 and this entry is dropped.
-            DAT3(RWCount) = WWss & " ----》》  " & "Time = " & CStr(DT) & " Cycles = " & CStr(TT1)
+            DAT3(RWCount) = WWss & " ----》》  " & "Time = " & DT & " Cycles = " & TT1
             RWCount = RWCount + 1
         Catch ex As Exception
             RWCount = 0
