@@ -152,10 +152,6 @@ Module G_LangChanged
             .ToolBarToolStripMenuItem.Text = LS(1119, LSp)
             .StatusBarToolStripMenuItem.Text = LS(1120, LSp)
 
-            With AFlang
-                .LangSelect.Items(0) = LS(1402, LSp)
-                .LangSelect.Items(1) = LS(1403, LSp)
-            End With
             .HelpMenu.Text = LS(1116, LSp)
             .HelptopicsMenuItem.Text = LS(1117, LSp)
             .AboutMenuItem.Text = LS(1115, LSp)

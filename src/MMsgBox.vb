@@ -38,7 +38,6 @@ Module MMsgBox
             .BNyes.Top = 300
             .BNno.Top = 300
             .Button1ng.Top = 300
-            .Button1.Top = 300
             '是否 Yes No
             Select Case Style
                 Case 1
